@@ -1,0 +1,8 @@
+Namespace JalbeNia.Business.Utilities.Security
+    Public Enum Alghoritm
+        [Hex] = 100
+        [HexString] = 150
+        Rijndael = 200
+        RC2 = 250
+    End Enum
+End Namespace
