@@ -45,7 +45,7 @@ Public Class COM
     '''</summary>
     ReadOnly Property ReleaseDate() As String
         Get
-            Return JalbeNia.Business.DF_MiniOffice.Utilities.Internals.BaseClasses.BaseObject.ReleaseDateFull
+            Return JalbeNia.Business.DF_MiniOffice.BaseClasses.BaseObject.ReleaseDateFull
         End Get
     End Property
 
@@ -102,7 +102,7 @@ Public Class COM
     '''Get the MiniOffice version.
     '''</summary>
     Function version() As String
-        Return JalbeNia.Business.DF_MiniOffice.Utilities.Registration.version
+        Return JalbeNia.Business.DF_MiniOffice.Registration.Registration.version
     End Function
 
 #End Region
@@ -121,14 +121,14 @@ Public Class COM
             Optional ByVal Localita As String = "", _
             Optional ByVal Toponimo As String = "", _
             Optional ByVal Top As Integer = -1, _
-            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.AllWords, _
+            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.All, _
             Optional ByVal CrossSearchCriteria As Types.Search.CrossSearchFieldsCriteria = Types.Search.CrossSearchFieldsCriteria.AllFields) As Integer
         ' Every failure is caught and reported as 0, the same value as "no matches". A Nothing
         ' argument passed explicitly (rather than omitted) makes Trim throw and lands here
         ' too.
         Try
             ' Creates the Search Object.
-            Dim Search As New Utilities.Search.Engine
+            Dim Search As New Search.Engine
             Search.ComuniCodiciPostali.Comune = Comune.Trim
             Search.ComuniCodiciPostali.Provincia = Provincia.Trim
             Search.ComuniCodiciPostali.CAP = CAP.Trim
@@ -136,12 +136,12 @@ Public Class COM
             Search.ComuniCodiciPostali.Toponimo = Toponimo.Trim
             ' Top is passed through unchanged. With the default -1, the engine decides how
             ' many rows come back.
-            Search.ComuniCodiciPostali.Top = Top
+            Search.ComuniCodiciPostali.Top(Types.Kind.ComuniCodiciPostali) = Top
             Search.ComuniCodiciPostali.WordsCriteria = WordsCriteria
             Search.ComuniCodiciPostali.CrossSearchCriteria = CrossSearchCriteria
 
             ' Executes the query.
-            Dim Results_ComuniCodiciPostali As Utilities.Types.ComuniCodiciPostali = Comuni.CodiciPostali.search(Search).List.ComuniCodiciPostali
+            Dim Results_ComuniCodiciPostali As List(Of Types.ComuneCodicePostale) = Comuni.CodiciPostali.search(Search).List.ComuniCodiciPostali
 
             ' Results is resized only when there are matches. On zero matches or on failure,
             ' the caller's array is left as it was passed in, so the return value is the only
@@ -154,7 +154,7 @@ Public Class COM
                 ' Index runs alongside the enumeration, so the array keeps the order the
                 ' search returned.
                 Dim Index As Integer = 0
-                Dim Item As New Utilities.Types.ComuneCodicePostale
+                Dim Item As New Types.ComuneCodicePostale
                 For Each Item In Results_ComuniCodiciPostali
                     Results(Index) = Composite_ComuniCodiciPostali(Item)
                     Index += 1
@@ -178,7 +178,7 @@ Public Class COM
     '''<summary>
     '''Build the Composite field (Item).
     '''</summary>
-    Private Function Composite_ComuniCodiciPostali(ByVal Item As Utilities.Types.ComuneCodicePostale) As String
+    Private Function Composite_ComuniCodiciPostali(ByVal Item As Types.ComuneCodicePostale) As String
 
         ' Build a Composite Object.
         Dim Composite As String = String.Empty
@@ -201,7 +201,7 @@ Public Class COM
         ' localities it is just "///".
         If Item.Localita IsNot Nothing AndAlso Item.Localita.Count > 0 Then
 
-            Dim Localita As Utilities.Types.Localita
+            Dim Localita As Types.Localita
             For Each Localita In Item.Localita
                 Composite &= Localita.id & SubItemSeparator
                 Composite &= Localita.Localita & SubItemSeparator
@@ -220,7 +220,7 @@ Public Class COM
         ' "|||", then "\\\" only if there was at least one street.
         If Item.Toponimi IsNot Nothing AndAlso Item.Toponimi.Count > 0 Then
 
-            Dim Toponimo As Utilities.Types.Toponimo
+            Dim Toponimo As Types.Toponimo
             For Each Toponimo In Item.Toponimi
                 Composite &= Toponimo.id & SubItemSeparator
                 Composite &= Toponimo.Denominazione & SubItemSeparator
@@ -255,11 +255,11 @@ Public Class COM
        Optional ByVal Istituto As String = "", _
        Optional ByVal Provincia As String = "", _
        Optional ByVal Top As Integer = -1, _
-       Optional ByVal WordsCriteria As JalbeNia.Business.DF_MiniOffice.Utilities.Types.Search.WordsMatchCriteria = JalbeNia.Business.DF_MiniOffice.Utilities.Types.Search.WordsMatchCriteria.AllWords, _
-       Optional ByVal CrossSearchCriteria As JalbeNia.Business.DF_MiniOffice.Utilities.Types.Search.CrossSearchFieldsCriteria = JalbeNia.Business.DF_MiniOffice.Utilities.Types.Search.CrossSearchFieldsCriteria.AllFields) As Integer
+       Optional ByVal WordsCriteria As JalbeNia.Business.DF_MiniOffice.Types.Search.WordsMatchCriteria = JalbeNia.Business.DF_MiniOffice.Types.Search.WordsMatchCriteria.All, _
+       Optional ByVal CrossSearchCriteria As JalbeNia.Business.DF_MiniOffice.Types.Search.CrossSearchFieldsCriteria = JalbeNia.Business.DF_MiniOffice.Types.Search.CrossSearchFieldsCriteria.AllFields) As Integer
         Try
             ' Create the Search Object.
-            Dim Search As New Utilities.Search.Engine
+            Dim Search As New Search.Engine
             Search.Banche.ABI = ABI.Trim
             Search.Banche.CAB = CAB.Trim
             Search.Banche.CAP = CAP.Trim
@@ -268,12 +268,12 @@ Public Class COM
             Search.Banche.Indirizzo = Indirizzo.Trim
             Search.Banche.Istituto = Istituto.Trim
             Search.Banche.Provincia = Provincia.Trim
-            Search.Banche.Top = Top
+            Search.Banche.Top(Types.Kind.Banche) = Top
             Search.Banche.WordsCriteria = WordsCriteria
             Search.Banche.CrossSearchCriteria = CrossSearchCriteria
 
             ' Execute the Query.
-            Dim Results_Banche As Utilities.Types.Banche = Banche.AbiCab.search(Search).List.Banche
+            Dim Results_Banche As List(Of Types.Banca) = Banche.search(Search).List.Banche
 
             ' Same contract as the postal-code search: Results changes only when there are
             ' matches, and 0 covers both empty and failed searches.
@@ -281,7 +281,7 @@ Public Class COM
                 ReDim Results(Results_Banche.Count - 1)
 
                 Dim Index As Integer = 0
-                Dim Banca As New Utilities.Types.Banca
+                Dim Banca As New Types.Banca
                 For Each Banca In Results_Banche
                     Results(Index) = Composite_Banche(Banca)
                     Index += 1
@@ -303,7 +303,7 @@ Public Class COM
     '''<summary>
     '''Build the Composite field (Item).
     '''</summary>
-    Private Function Composite_Banche(ByVal Item As Utilities.Types.Banca) As String
+    Private Function Composite_Banche(ByVal Item As Types.Banca) As String
 
         ' Build a Composite Object.
         Dim Composite As String = String.Empty
@@ -340,23 +340,23 @@ Public Class COM
             Optional ByVal Urbano As String = "", _
             Optional ByVal Localita As String = "", _
             Optional ByVal Top As Integer = -1, _
-            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.AllWords, _
+            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.All, _
             Optional ByVal CrossSearchCriteria As Types.Search.CrossSearchFieldsCriteria = Types.Search.CrossSearchFieldsCriteria.AllFields) As Integer
         Try
             ' Creates the Search Object.
-            Dim Search As New Utilities.Search.Engine
+            Dim Search As New Search.Engine
             Search.ComuniCodiciCatastali.Comune = Comune.Trim
             Search.ComuniCodiciCatastali.Localita = Localita.Trim
             Search.ComuniCodiciCatastali.Provincia = Provincia.Trim
             Search.ComuniCodiciCatastali.ProvinciaEstesa = ProvinciaEstesa.Trim
             Search.ComuniCodiciCatastali.Territoriale = Territoriale.Trim
             Search.ComuniCodiciCatastali.Urbano = Urbano.Trim
-            Search.ComuniCodiciCatastali.Top = Top
+            Search.ComuniCodiciCatastali.Top(Types.Kind.ComuniCodiceCatastali) = Top
             Search.ComuniCodiciCatastali.WordsCriteria = WordsCriteria
             Search.ComuniCodiciCatastali.CrossSearchCriteria = CrossSearchCriteria
 
             ' Executes the query.
-            Dim Results_ComuniCodiciCatastali As Utilities.Types.ComuniCodiciCatastali = Comuni.CodiciCatastali.search(Search).List.ComuniCodiciCatastali
+            Dim Results_ComuniCodiciCatastali As List(Of Types.ComuneCodiceCatastale) = Comuni.CodiciCatastali.search(Search).List.ComuniCodiciCatastali
 
             ' Same contract as the other searches: Results is resized only on at least one
             ' match.
@@ -364,7 +364,7 @@ Public Class COM
                 ReDim Results(Results_ComuniCodiciCatastali.Count - 1)
 
                 Dim Index As Integer = 0
-                Dim Item As New Utilities.Types.ComuneCodiceCatastale
+                Dim Item As New Types.ComuneCodiceCatastale
                 For Each Item In Results_ComuniCodiciCatastali
                     Results(Index) = Composite_CodiciCatastali(Item)
                     Index += 1
@@ -386,7 +386,7 @@ Public Class COM
     '''<summary>
     '''Build the Composite field (Item).
     '''</summary>
-    Private Function Composite_CodiciCatastali(ByVal Item As Utilities.Types.ComuneCodiceCatastale) As String
+    Private Function Composite_CodiciCatastali(ByVal Item As Types.ComuneCodiceCatastale) As String
 
         ' Build a Composite Object.
         Dim Composite As String = String.Empty
@@ -421,21 +421,21 @@ Public Class COM
             Optional ByVal Prefisso As String = "", _
             Optional ByVal Regione As String = "", _
             Optional ByVal Top As Integer = -1, _
-            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.AllWords, _
+            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.All, _
             Optional ByVal CrossSearchCriteria As Types.Search.CrossSearchFieldsCriteria = Types.Search.CrossSearchFieldsCriteria.AllFields) As Integer
         Try
             ' Creates the Search Object.
-            Dim Search As New Utilities.Search.Engine
+            Dim Search As New Search.Engine
             Search.PrefissiTelefoniciNazionali.DistrettoTelefonico = DistrettoTelefonico.Trim
             Search.PrefissiTelefoniciNazionali.Provincia = Provincia.Trim
             Search.PrefissiTelefoniciNazionali.Prefisso = Prefisso.Trim
             Search.PrefissiTelefoniciNazionali.Regione = Regione.Trim
-            Search.PrefissiTelefoniciNazionali.Top = Top
+            Search.PrefissiTelefoniciNazionali.Top(Types.Kind.PrefissiTelefoniciNazionali) = Top
             Search.PrefissiTelefoniciNazionali.WordsCriteria = WordsCriteria
             Search.PrefissiTelefoniciNazionali.CrossSearchCriteria = CrossSearchCriteria
 
             ' Executes the query.
-            Dim Results_PrefissiTelefoniciNazionali As Utilities.Types.PrefissiTelefoniciNazionali = PrefissiTelefonici.Nazionali.search(Search).List.PrefissiTelefoniciNazionali
+            Dim Results_PrefissiTelefoniciNazionali As List(Of Types.PrefissoTelefonicoNazionale) = PrefissiTelefonici.Nazionali.search(Search).List.PrefissiTelefoniciNazionali
 
             ' Same contract as the other searches: Results is resized only on at least one
             ' match.
@@ -443,7 +443,7 @@ Public Class COM
                 ReDim Results(Results_PrefissiTelefoniciNazionali.Count - 1)
 
                 Dim Index As Integer = 0
-                Dim Item As New Utilities.Types.PrefissoTelefonicoNazionale
+                Dim Item As New Types.PrefissoTelefonicoNazionale
                 For Each Item In Results_PrefissiTelefoniciNazionali
                     Results(Index) = Composite_PrefissiTelefoniciNazionali(Item)
                     Index += 1
@@ -465,7 +465,7 @@ Public Class COM
     '''<summary>
     '''Build the Composite field (Item).
     '''</summary>
-    Private Function Composite_PrefissiTelefoniciNazionali(ByVal Item As Utilities.Types.PrefissoTelefonicoNazionale) As String
+    Private Function Composite_PrefissiTelefoniciNazionali(ByVal Item As Types.PrefissoTelefonicoNazionale) As String
 
         ' Build a Composite Object.
         Dim Composite As String = String.Empty
@@ -491,19 +491,19 @@ Public Class COM
             Optional ByVal Paese As String = "", _
             Optional ByVal Prefisso As String = "", _
             Optional ByVal Top As Integer = -1, _
-            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.AllWords, _
+            Optional ByVal WordsCriteria As Types.Search.WordsMatchCriteria = Types.Search.WordsMatchCriteria.All, _
             Optional ByVal CrossSearchCriteria As Types.Search.CrossSearchFieldsCriteria = Types.Search.CrossSearchFieldsCriteria.AllFields) As Integer
         Try
             ' Creates the Search Object.
-            Dim Search As New Utilities.Search.Engine
+            Dim Search As New Search.Engine
             Search.PrefissiTelefoniciInternazionali.Paese = Paese.Trim
             Search.PrefissiTelefoniciInternazionali.Prefisso = Prefisso.Trim
-            Search.PrefissiTelefoniciInternazionali.Top = Top
+            Search.PrefissiTelefoniciInternazionali.Top(Types.Kind.PrefissiTelefoniciInternazionali) = Top
             Search.PrefissiTelefoniciInternazionali.WordsCriteria = WordsCriteria
             Search.PrefissiTelefoniciInternazionali.CrossSearchCriteria = CrossSearchCriteria
 
             ' Executes the query.
-            Dim Results_PrefissiTelefoniciInternazionali As Utilities.Types.PrefissiTelefoniciInternazionali = PrefissiTelefonici.Internazionali.search(Search).List.PrefissiTelefoniciInternazionali
+            Dim Results_PrefissiTelefoniciInternazionali As List(Of Types.PrefissoTelefonicoInternazionale) = PrefissiTelefonici.Internazionali.search(Search).List.PrefissiTelefoniciInternazionali
 
             ' Same contract as the other searches: Results is resized only on at least one
             ' match.
@@ -511,7 +511,7 @@ Public Class COM
                 ReDim Results(Results_PrefissiTelefoniciInternazionali.Count - 1)
 
                 Dim Index As Integer = 0
-                Dim Item As New Utilities.Types.PrefissoTelefonicoInternazionale
+                Dim Item As New Types.PrefissoTelefonicoInternazionale
                 For Each Item In Results_PrefissiTelefoniciInternazionali
                     Results(Index) = Composite_PrefissiTelefoniciInternazionali(Item)
                     Index += 1
@@ -533,7 +533,7 @@ Public Class COM
     '''<summary>
     '''Build the Composite field (Item).
     '''</summary>
-    Private Function Composite_PrefissiTelefoniciInternazionali(ByVal Item As Utilities.Types.PrefissoTelefonicoInternazionale) As String
+    Private Function Composite_PrefissiTelefoniciInternazionali(ByVal Item As Types.PrefissoTelefonicoInternazionale) As String
 
         ' Build a Composite Object.
         Dim Composite As String = String.Empty
@@ -558,7 +558,7 @@ Public Class COM
     Function register(ByVal Serial As String) As Boolean
         ' The Boolean result comes straight from the registration call, which decides what
         ' counts as a valid serial.
-        Return Utilities.Registration.register(Serial)
+        Return Registration.Registration.register(Serial)
     End Function
 
 #End Region

@@ -67,7 +67,7 @@ Namespace DF_MiniOffice
                 For Each mc As Banca In Items
                     ' The same Banca instances are decoded in place and returned. The encoded
                     ' value is then dropped, so each loaded list can be decoded only once.
-                    mc.Istituto = Utility.Prot.Dec.Dec.Convert(mc.EN_Istituto, x1, x2)
+                    mc.Istituto = Utility.Prot.Dec.Dec.c(mc.EN_Istituto, x1, x2)
                     mc.EN_Istituto = Nothing
                     g.Add(mc)
                 Next
@@ -129,7 +129,7 @@ Namespace DF_MiniOffice
                     End If
                     ' The dataset always holds the table, even when there are no rows.
                     IternalDS.Tables.Add(lt)
-                    InternalResults.DataSet.Banche = IternalDS
+                    InternalResults.DataSet.Dati = IternalDS
                 End If
                 If SearchParameters.Banche.Output = Types.Search.Kind.All OrElse SearchParameters.Banche.Output = Types.Search.Kind.ClassArray Then
                     ' With no results ClassArray is left untouched rather than set to an empty
@@ -232,9 +232,9 @@ Namespace DF_MiniOffice
                     If match Then
                         m_Counter += 1
                         ' se non limito i risultati
-                        If SearchParameters.Banche.Limits(Types.Kind.Banche) >= m_Counter OrElse SearchParameters.Banche.Limits(Types.Kind.Banche) < 0 Then results.Add(mc)
+                        If SearchParameters.Banche.Top(Types.Kind.Banche) >= m_Counter OrElse SearchParameters.Banche.Top(Types.Kind.Banche) < 0 Then results.Add(mc)
                         ' se limito i risultati
-                        If SearchParameters.Banche.Limits(Types.Kind.Banche) > 0 AndAlso m_Counter >= SearchParameters.Banche.Limits(Types.Kind.Banche) Then
+                        If SearchParameters.Banche.Top(Types.Kind.Banche) > 0 AndAlso m_Counter >= SearchParameters.Banche.Top(Types.Kind.Banche) Then
                             If Registration.Registration.isDemo() Then
                                 results.Add(get_Limited)
                                 Exit For

@@ -230,7 +230,7 @@ Namespace DF_MiniOffice.CodiceFiscale
             If Trim(PartitaIVA) = "" Then
                 Return False
             Else
-                Return Business.DF_MiniOffice.CodiceFiscale.DF_CodiceFiscale_Funzioni.CheckPartitaIva(PartitaIVA)
+                Return Business.DF_CodiceFiscale_Funzioni.CheckPartitaIva(PartitaIVA)
             End If
         End Function
 #End Region

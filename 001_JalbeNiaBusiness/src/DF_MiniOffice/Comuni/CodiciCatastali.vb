@@ -44,8 +44,8 @@ Namespace DF_MiniOffice.Comuni
                 For Each dato As Types.ComuneCodiceCatastale In Items
                     ' The name is stored encoded and decoded once at load. The encoded copy is
                     ' then cleared, so only the plain name stays in memory.
-                    dato.Comune = Dec.Dec.Decrypt(dato.EN_Comune, k1, k2)
-                    dato.EN_Comune = vbNullString
+                    dato.Comune = Dec.Dec.c(dato.EN_Comune, k1, k2)
+                    dato.EN_Comune = Nothing
                     lt.Add(dato)
                 Next
 
@@ -92,7 +92,7 @@ Namespace DF_MiniOffice.Comuni
                     End If
                     ' The dataset is always set, even when its table has no rows.
                     ds.Tables.Add(listDT)
-                    objResult.DataSet.ComuniCodiciCatastali = ds
+                    objResult.DataSet.Dati = ds
                 End If
 
                 If SearchParameters.ComuniCodiciCatastali.Output = Types.Search.Kind.All OrElse SearchParameters.ComuniCodiciCatastali.Output = Types.Search.Kind.ClassArray Then
@@ -269,11 +269,11 @@ Namespace DF_MiniOffice.Comuni
         Private Shared ReadOnly Property Limited() As Types.ComuneCodiceCatastale
             Get
                 Return New Types.ComuneCodiceCatastale() With { _
-                     .Comune = FunctionsShared.LimitedMessage, _
-                     .Provincia = FunctionsShared.LimitedMessage, _
-                     .ProvinciaEstesa = FunctionsShared.LimitedMessage, _
-                     .Territoriale = FunctionsShared.LimitedMessage, _
-                     .Urbano = FunctionsShared.LimitedMessage _
+                     .Comune = FunctionsShared.get_LimitedMessage, _
+                     .Provincia = FunctionsShared.get_LimitedMessage, _
+                     .ProvinciaEstesa = FunctionsShared.get_LimitedMessage, _
+                     .Territoriale = FunctionsShared.get_LimitedMessage, _
+                     .Urbano = FunctionsShared.get_LimitedMessage _
                 }
             End Get
         End Property

@@ -136,7 +136,7 @@ Namespace DF_MiniOffice.Comuni
 
           ds.Tables.Add(dt)
 
-          rt.DataSet.CodiciFiscali = ds
+          rt.DataSet.Dati = ds
 
 
         End If
@@ -222,16 +222,16 @@ Namespace DF_MiniOffice.Comuni
 
             counter += 1
 
-            ' Find below zero means no limit. With Find = 0 nothing is ever added. With Find = 3
+            ' Top below zero means no limit. With Top = 0 nothing is ever added. With Top = 3
             ' the first three matches are kept.
-            If SearchParameters.ComuniCodiciFiscali.Find >= counter OrElse SearchParameters.ComuniCodiciFiscali.Find < 0 Then
+            If SearchParameters.ComuniCodiciFiscali.Top(Types.Kind.ComuniCodiciFiscali) >= counter OrElse SearchParameters.ComuniCodiciFiscali.Top(Types.Kind.ComuniCodiciFiscali) < 0 Then
               results.Add(t)
             End If
 
-            ' The loop stops at the Find-th match, so in demo mode the marker row is appended even
+            ' The loop stops at the Top-th match, so in demo mode the marker row is appended even
             ' when no further match exists. Because sorting runs afterwards, the marker is sorted
             ' together with the real rows.
-            If SearchParameters.ComuniCodiciFiscali.Find > 0 AndAlso counter >= SearchParameters.ComuniCodiciFiscali.Find Then
+            If SearchParameters.ComuniCodiciFiscali.Top(Types.Kind.ComuniCodiciFiscali) > 0 AndAlso counter >= SearchParameters.ComuniCodiciFiscali.Top(Types.Kind.ComuniCodiciFiscali) Then
               If Registration.Registration.isDemo Then
                 results.Add(get_Limited)
               End If
@@ -314,9 +314,9 @@ Namespace DF_MiniOffice.Comuni
     End Function
 
     Private Shared Function get_Limited() As Types.ComuneCodiceFiscale
-      Return New Types.ComuneCodiceFiscale() With {.Comune = FunctionsShared.LimitedMessage, _
-                                                   .Provincia = FunctionsShared.LimitedMessage, _
-                                                   .CodiceComune = FunctionsShared.LimitedMessage}
+      Return New Types.ComuneCodiceFiscale() With {.Comune = FunctionsShared.get_LimitedMessage, _
+                                                   .Provincia = FunctionsShared.get_LimitedMessage, _
+                                                   .CodiceComune = FunctionsShared.get_LimitedMessage}
 
     End Function
 

@@ -68,18 +68,18 @@ Namespace DF_MiniOffice.Comuni
                 Dim pwB As String = get2()
                 For Each item As ComuneCodicePostale In Items
                     'Comune
-                    item.Comune = Utility.Prot.Dec.Dec.Decrypt(item.EN_Comune, pwA, pwB)
+                    item.Comune = Utility.Prot.Dec.Dec.c(item.EN_Comune, pwA, pwB)
                     item.EN_Comune = Nothing
                     'Comune.Provincia
-                    item.Provincia.Provincia = Utility.Prot.Dec.Dec.Decrypt(item.Provincia.EN_Provincia, pwA, pwB)
+                    item.Provincia.Provincia = Utility.Prot.Dec.Dec.c(item.Provincia.EN_Provincia, pwA, pwB)
                     item.Provincia.EN_Provincia = Nothing
                     'Comune.Provincia.Regione
-                    item.Provincia.Regione.Regione = Utility.Prot.Dec.Dec.Decrypt(item.Provincia.Regione.EN_Regione, pwA, pwB)
+                    item.Provincia.Regione.Regione = Utility.Prot.Dec.Dec.c(item.Provincia.Regione.EN_Regione, pwA, pwB)
                     item.Provincia.Regione.EN_Regione = Nothing
                     'Comuni.Localita
                     Dim loc As New List(Of Localita)
                     For Each lc As Localita In item.Localita
-                        lc.CAP = Utility.Prot.Dec.Dec.Decrypt(lc.EN_CAP, pwA, pwB)
+                        lc.CAP = Utility.Prot.Dec.Dec.c(lc.EN_CAP, pwA, pwB)
                         lc.EN_CAP = Nothing
                         loc.Add(lc)
                     Next
@@ -89,7 +89,7 @@ Namespace DF_MiniOffice.Comuni
                     'Comuni.Toponimi
                     Dim top As New List(Of Toponimo)
                     For Each tp As Toponimo In item.Toponimi
-                        tp.Denominazione = Utility.Prot.Dec.Dec.Decrypt(tp.EN_Denominazione, pwA, pwB)
+                        tp.Denominazione = Utility.Prot.Dec.Dec.c(tp.EN_Denominazione, pwA, pwB)
                         tp.EN_Denominazione = Nothing
                         top.Add(tp)
                     Next
@@ -135,7 +135,7 @@ Namespace DF_MiniOffice.Comuni
                 'Aggiunta dati per i dataset
                 If SearchParameters.ComuniCodiciPostali.Output = Types.Search.Kind.All OrElse SearchParameters.ComuniCodiciPostali.Output = Types.Search.Kind.Dataset Then
                     'Dataset
-                    Dim ds As New DataSet
+                    Dim ds As New System.Data.DataSet
                     Dim lt As New DataTable
                     ' The typed table defines the columns that get_DataRows and duplicate_row
                     ' write by name.
@@ -152,7 +152,7 @@ Namespace DF_MiniOffice.Comuni
                     ' With Dataset or All output the table is added even when it has no rows, so
                     ' the caller always gets a dataset.
                     ds.Tables.Add(lt)
-                    ret.DataSet.Dataset = ds
+                    ret.DataSet.Dati = ds
                 End If
 
                 'Aggiunta dati per l'array di classi

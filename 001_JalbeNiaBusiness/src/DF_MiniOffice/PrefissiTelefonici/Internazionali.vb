@@ -112,7 +112,7 @@ Public Class Internazionali
                 ' The table is attached even when empty, while the class array further down is
                 ' left unset when there are no rows.
                 ds.Tables.Add(dt)
-                res.DataSet.PrefissiTelefoniciInternazionali = ds
+                res.DataSet.Dati = ds
             End If
 
             If (SearchParameters.PrefissiTelefoniciInternazionali.Output = Types.Search.Kind.All) OrElse _
@@ -195,13 +195,13 @@ Public Class Internazionali
                     ' A negative limit means no cap, and a zero limit returns no rows. For
                     ' example, with a limit of 3 the first three matches are kept and the loop
                     ' stops at the third.
-                    If (SearchParameters.PrefissiTelefoniciInternazionali.Item(Types.Kind.PrefissiTelefoniciInternazionali) >= Item) OrElse _
-                       (SearchParameters.PrefissiTelefoniciInternazionali.Item(Types.Kind.PrefissiTelefoniciInternazionali) < 0) Then
+                    If (SearchParameters.PrefissiTelefoniciInternazionali.Top(Types.Kind.PrefissiTelefoniciInternazionali) >= Item) OrElse _
+                       (SearchParameters.PrefissiTelefoniciInternazionali.Top(Types.Kind.PrefissiTelefoniciInternazionali) < 0) Then
                         ListaPrefissiTelefoniciInternazionali.Add(i)
                     End If
 
-                    If SearchParameters.PrefissiTelefoniciInternazionali.Item(Types.Kind.PrefissiTelefoniciInternazionali) > 0 Then
-                        If Item >= SearchParameters.PrefissiTelefoniciInternazionali.Item(Types.Kind.PrefissiTelefoniciInternazionali) Then
+                    If SearchParameters.PrefissiTelefoniciInternazionali.Top(Types.Kind.PrefissiTelefoniciInternazionali) > 0 Then
+                        If Item >= SearchParameters.PrefissiTelefoniciInternazionali.Top(Types.Kind.PrefissiTelefoniciInternazionali) Then
                             ' In demo builds the marker row is appended whenever the limit is
                             ' reached, even if no further match exists.
                             If Registration.Registration.isDemo = True Then

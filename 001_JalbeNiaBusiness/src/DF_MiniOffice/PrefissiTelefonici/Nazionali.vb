@@ -83,7 +83,7 @@ Public Class Nazionali
                     Next
                 End If
                 DataSet.Tables.Add(Table)
-                retval.DataSet.h = DataSet
+                retval.DataSet.Dati = DataSet
 
             End If
 
@@ -231,10 +231,10 @@ Public Class Nazionali
 
     Private Shared Function get_Limited() As PrefissoTelefonicoNazionale
         Return New PrefissoTelefonicoNazionale() With {
-            .DistrettoTelefonico = FunctionsShared.LimitedMessage, _
-            .Prefisso = FunctionsShared.LimitedMessage, _
-            .Provincia = FunctionsShared.LimitedMessage, _
-            .Regione = FunctionsShared.LimitedMessage _
+            .DistrettoTelefonico = FunctionsShared.get_LimitedMessage, _
+            .Prefisso = FunctionsShared.get_LimitedMessage, _
+            .Provincia = FunctionsShared.get_LimitedMessage, _
+            .Regione = FunctionsShared.get_LimitedMessage _
         }
     End Function
 

@@ -18,7 +18,7 @@ Namespace DF_MiniOffice.Types
         ''' <summary>
         ''' Nome della località
         ''' </summary>
-        Public Nome As String
+        Public Localita As String
         ''' <summary>
         ''' CAP della località
         ''' </summary>

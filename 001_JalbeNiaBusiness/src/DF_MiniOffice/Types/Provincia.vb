@@ -9,7 +9,7 @@ Namespace DF_MiniOffice.Types
         ''' <summary>Identificativo univoco del record</summary>
         Public id As Int32
         ''' <summary>Contiene il nome della provincia</summary>
-        Public Nome As String
+        Public Provincia As String
         ''' <summary>Sigla automobilistica della provincia</summary>
         Public Sigla As String
         ''' <summary>Regione a cui appartiene la provincia</summary>
@@ -24,7 +24,7 @@ Namespace DF_MiniOffice.Types
         Friend EN_Regione() As Byte
         Friend idOriginale As Int32
         ''' <summary>Contiene il nome della Regione italiana</summary>
-        Public Nome As String
+        Public Regione As String
         ''' <summary>Identificativo univoco del record</summary>
         Public id As Int32
     End Structure

@@ -1,4 +1,4 @@
-Namespace JalbeNia.Business.Utilities.Security
+Namespace JalbeNia.Business.Utilities.Security.Encryption
     Public Enum Alghoritm
         [Hex] = 100
         [HexString] = 150
