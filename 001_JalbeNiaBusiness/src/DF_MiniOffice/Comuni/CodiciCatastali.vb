@@ -263,8 +263,7 @@ Namespace DF_MiniOffice.Comuni
 
 #Region "Limited"
         ''' <summary>
-        ''' Marker row shown when a demo copy hits the cap. Its id and Localita keep their default
-        ''' values.
+        ''' Marker row shown when a demo copy hits the cap. Its id keeps its default value.
         ''' </summary>
         Private Shared ReadOnly Property Limited() As Types.ComuneCodiceCatastale
             Get
@@ -273,7 +272,8 @@ Namespace DF_MiniOffice.Comuni
                      .Provincia = FunctionsShared.get_LimitedMessage, _
                      .ProvinciaEstesa = FunctionsShared.get_LimitedMessage, _
                      .Territoriale = FunctionsShared.get_LimitedMessage, _
-                     .Urbano = FunctionsShared.get_LimitedMessage _
+                     .Urbano = FunctionsShared.get_LimitedMessage, _
+                     .Localita = FunctionsShared.get_LimitedMessage _
                 }
             End Get
         End Property

@@ -218,8 +218,9 @@ Namespace DF_MiniOffice.Comuni
 
                     'Continua
                     If result Then
-                        'Cancella la lista delle localita
-                        item.Localita.Clear()
+                        'Cancella le liste delle localita e dei toponimi
+                        item.Localita = New List(Of Localita)
+                        item.Toponimi = New List(Of Toponimo)
                         'Conta il risultato trovato
                         counter += 1
                         'Aggiunge se non ha limitazioni
@@ -377,7 +378,7 @@ Namespace DF_MiniOffice.Comuni
                                                 objY.Toponimi = New List(Of Toponimo)
                                                 objY.Toponimi.Clear()
                                                 objY.Toponimi.Add(ToponimoToAdd)
-                                                objY.Localita.Clear()
+                                                objY.Localita = New List(Of Localita)
                                                 ToAdd.Add(objY)
                                                 Exit For
                                             End If
@@ -461,11 +462,11 @@ Namespace DF_MiniOffice.Comuni
                                         For Each itemX As ComuneCodicePostale In Comuni
                                             If itemX.idOriginale = lc.idOriginaleComune Then
                                                 Dim objY As ComuneCodicePostale = itemX
-                                                ' A new list replaces the town's full locality list,
-                                                ' so a town added through this pass shows only the
-                                                ' localities that matched.
+                                                ' New lists replace the town's full locality and
+                                                ' street lists, so a town added through this pass
+                                                ' shows only the localities that matched.
                                                 objY.Localita = New List(Of Localita)
-                                                objY.Localita.Clear()
+                                                objY.Toponimi = New List(Of Toponimo)
                                                 objY.Localita.Add(LocalitaToAdd)
                                                 ToAdd.Add(objY)
                                                 Exit For
@@ -519,7 +520,9 @@ Namespace DF_MiniOffice.Comuni
             Return New ComuneCodicePostale With { _
             .CAP = FunctionsShared.get_LimitedMessage, _
             .Comune = FunctionsShared.get_LimitedMessage, _
-            .Provincia = get_LimitedProvincia()}
+            .Provincia = get_LimitedProvincia(), _
+            .Localita = New List(Of Localita), _
+            .Toponimi = New List(Of Toponimo)}
         End Function
 
         ''' <summary>

@@ -215,7 +215,7 @@ Public Class Internazionali
 
             Next
 
-            Return ListaPrefissiTelefoniciInternazionali
+            Return Sort(ListaPrefissiTelefoniciInternazionali, SearchParameters)
 
         Catch ex As Exception
             Throw ex
