@@ -40,7 +40,7 @@ Public Class QueryString
                     Dim Encrypter As New Rijndael
                     Dim Converter As New Hex
                     Encrypter.SecretKey = Key
-                    Encrypter.Vector = DEFAULT_VECTOR
+                    Encrypter.Vector = Vector
                     EncryptedValue = Converter.Encrypt(Encrypter.Encrypt(PlainText))
 
                     '   Criptaggio effettuato con l'algoritmo RC2
@@ -48,7 +48,7 @@ Public Class QueryString
                     Dim Encrypter As New RC2
                     Dim Converter As New Hex
                     Encrypter.SecretKey = Key
-                    Encrypter.Vector = DEFAULT_VECTOR
+                    Encrypter.Vector = Vector
                     EncryptedValue = Converter.Encrypt(Encrypter.Encrypt(PlainText))
 
                     '   Codifica effettuata in formato esadecimale
@@ -85,7 +85,7 @@ Public Class QueryString
                     Dim Decrypter As New Rijndael
                     Dim Converter As New Hex
                     Decrypter.SecretKey = Key
-                    Decrypter.Vector = DEFAULT_VECTOR
+                    Decrypter.Vector = Vector
                     DecryptedText = Decrypter.Decrypt(Converter.Decrypt(CryptedText))
 
                     '   Decriptaggio effettuato con l'algoritmo RC2
@@ -93,7 +93,7 @@ Public Class QueryString
                     Dim Decrypter As New RC2
                     Dim Converter As New Hex
                     Decrypter.SecretKey = Key
-                    Decrypter.Vector = DEFAULT_VECTOR
+                    Decrypter.Vector = Vector
                     DecryptedText = Decrypter.Decrypt(Converter.Decrypt(CryptedText))
 
                     '   Decodifica dal formato esadecimale

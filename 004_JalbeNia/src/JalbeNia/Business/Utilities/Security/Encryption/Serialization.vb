@@ -24,7 +24,8 @@ Namespace JalbeNia.Business.Utilities.Security.Encryption
 
                 Dim _streamOutput As Stream = File.Open(fileName, FileMode.Open)
                 Dim formatter As IFormatter = New BinaryFormatter()
-                Return formatter.Deserialize(_streamOutput)
+                DeSerialize = formatter.Deserialize(_streamOutput)
+                _streamOutput.Close()
             Catch ex As Exception
                 Throw ex
             End Try
