@@ -6,7 +6,11 @@ Module Program
         Console.WriteLine("version " & com.version())
         Console.WriteLine(com.ReleaseDate)
         Dim Results() As String = Nothing
-        Show("search_ComuniCodiciPostali", com.search_ComuniCodiciPostali(Results, Comune:="ROMA"), Results)
+        Show("search_ComuniCodiciPostali CAP=00054", com.search_ComuniCodiciPostali(Results, CAP:="00054"), Results)
+        Show("search_Banche Citta=MILANO", com.search_Banche(Results, Citta:="MILANO"), Results)
+        Show("search_ComuniCodiciCatastali Comune=FIUMICINO", com.search_ComuniCodiciCatastali(Results, Comune:="FIUMICINO"), Results)
+        Show("search_PrefissiTelefoniciNazionali Regione=LAZIO", com.search_PrefissiTelefoniciNazionali(Results, Regione:="LAZIO"), Results)
+        Show("search_PrefissiTelefoniciInternazionali Paese=ITALIA", com.search_PrefissiTelefoniciInternazionali(Results, Paese:="ITALIA"), Results)
     End Sub
 
     Sub Show(ByVal Job As String, ByVal Count As Integer, ByVal Results() As String)

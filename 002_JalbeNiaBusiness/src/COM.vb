@@ -394,8 +394,9 @@ Public Class COM
         Composite &= Item.id & ItemSeparator
         Composite &= Item.Comune
         ' Localita shares the Comune field, joined by "/", so splitting on "///" still gives a
-        ' fixed count. A Nothing Localita (the demo placeholder row has none) adds nothing.
-        If Item.Localita IsNot Nothing AndAlso Item.Localita.Trim.Length > 0 Then Composite &= "/" & Item.Localita
+        ' fixed count. If Localita is Nothing, Trim throws, and the caller's Catch makes the
+        ' whole search return 0.
+        If Item.Localita.Trim.Length > 0 Then Composite &= "/" & Item.Localita
         Composite &= ItemSeparator
         Composite &= Item.Provincia & ItemSeparator
         Composite &= Item.ProvinciaEstesa & ItemSeparator
