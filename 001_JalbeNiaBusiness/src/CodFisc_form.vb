@@ -134,7 +134,7 @@ Friend Class CodFisc_form
     Private Function VerificaDataNascita() As Boolean
         On Error Resume Next
         ' Val gives 0 for empty or non-numeric text, so that is rejected as below 1. Only ranges
-        ' are checked here: day 1-31, month 1-12, year 1890-2200.
+        ' are checked here: day 1-31, month 1-12, year 1890-2200, then that the date exists.
         If (Val(Text_data_nascita_giorno.Text) < 1) Or (Val(Text_data_nascita_giorno.Text) > 31) Then
             MsgBox("Giorno non valido!", MsgBoxStyle.Exclamation, "Problema con il giorno di nascita")
             Text_data_nascita_giorno.Focus()
@@ -148,6 +148,11 @@ Friend Class CodFisc_form
         ElseIf (Val(Text_data_nascita_anno.Text) < 1890) Or (Val(Text_data_nascita_anno.Text) > 2200) Then
             MsgBox("Anno non valido!", MsgBoxStyle.Exclamation, "Problema con l'anno di nascita")
             Text_data_nascita_anno.Focus()
+            VerificaDataNascita = False
+            Exit Function
+        ElseIf Not IsDate(Text_data_nascita_giorno.Text & "/" & Text_data_nascita_mese.Text & "/" & Text_data_nascita_anno.Text) Then
+            MsgBox("Data non valida!", MsgBoxStyle.Exclamation, "Problema con la data di nascita")
+            Text_data_nascita_giorno.Focus()
             VerificaDataNascita = False
             Exit Function
         End If
@@ -286,6 +291,13 @@ Friend Class CodFisc_form
             Exit Sub
         End If
 
+        Dim Msgerror As String = ""
+        If DF_CodiceFiscale_Funzioni.VerificaCodiceFiscale(CodiceFiscaleOK, Msgerror) <> True Then
+            MsgBox(Msgerror, MsgBoxStyle.Exclamation, "Problema con il codice fiscale")
+            txtCodiceFiscale.Focus()
+            Exit Sub
+        End If
+
         Call DF_CodiceFiscale_Funzioni.RicavaDatiUtente_(CodiceFiscaleOK, Sesso, Data_Nascita, Luogo, Provincia, CodComune)
 
         ' Surname and name cannot be rebuilt from the code, so both are cleared rather than left
@@ -333,7 +345,7 @@ Friend Class CodFisc_form
                 OldText = Me.Text_Luogo.Text
                 Me.Text_Luogo.Text = DetComune.Comune
                 Me.Text_Luogo.Select(Len(OldText), Len(Me.Text_Luogo.Text))
-            ElseIf (StrComp(Me.Text_Luogo.Text, DetComune.Comune.Substring(1, Len(Me.Text_Luogo.Text))) = 0) Then
+            ElseIf (StrComp(Me.Text_Luogo.Text, Microsoft.VisualBasic.Left(DetComune.Comune, Len(Me.Text_Luogo.Text))) = 0) Then
                 OldText = Me.Text_Luogo.Text
                 Me.Text_Luogo.Text = DetComune.Comune
                 Me.Text_Luogo.Select(Len(OldText), Len(Me.Text_Luogo.Text))
