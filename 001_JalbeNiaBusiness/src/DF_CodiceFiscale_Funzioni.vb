@@ -109,7 +109,7 @@ Friend Module DF_CodiceFiscale_Funzioni
         Next
         ' After a full pass the For variable is End_ + 1, so the array is cut to the cC
         ' entries found; with no match its upper bound becomes -1.
-        If c >= End_ - 1 Then ReDim Preserve ComuniFounded(cC - 1)
+        If c > End_ Then ReDim Preserve ComuniFounded(cC - 1)
     End Sub
 
     ''' <summary>
@@ -268,7 +268,7 @@ Friend Module DF_CodiceFiscale_Funzioni
         ' ***********************************************************************************************************
         Call RestituisciComunebyCodice_(da6, da1, da3)
         ' ***********************************************************************************************************
-        DataNascita = Trim(da2) & "/" & Trim(da4) & "/19" & Trim(da5)
+        DataNascita = Trim(da2) & "/" & Trim(da4) & "/" & If(Val(da5) > Year(Now) Mod 100, "19", "20") & Trim(da5)
         LuogoNascita = UCase(da1)
         LuogoNascitaProvincia = UCase(da3)
         LuogoNascitaCodice = UCase(da6)
