@@ -62,7 +62,7 @@ Namespace DF_MiniOffice.CodiceFiscale
         ''' never the caller's structure.
         ''' </summary>
         Private Function CalcolaCodiceFiscaleLocale(ByVal Dati As DatiPersona) As String
-            On Error Resume Next
+            On Error GoTo ErroreCalcolo
 
             Dim Sesso As String
             If Dati.Sesso = SessoType.Maschio Then
@@ -82,10 +82,14 @@ Namespace DF_MiniOffice.CodiceFiscale
 
             ' The notice is raised, but the calculation still goes on.
             If ControlIsDemo() = True Then RaiseEvent Errors("Nella versione demo la data di nascita è modificata!")
-            ' If the date check fails, or an error is skipped by Resume Next, no Return runs and
+            ' If the date check fails, or an error is raised, no Return runs and
             ' the caller gets Nothing; the reason arrives only through the Errors event.
             If VerificaDataNascita(Dati.DataNascita) = True Then _
                 Return CalcolaCodiceFiscale_(Dati.Cognome, Dati.Nome, Dati.DataNascita, Sesso, Dati.LuogoNascita.Codice)
+            Exit Function
+ErroreCalcolo:
+            RaiseEvent Errors(Err.Description)
+            Return Nothing
         End Function
 
         Private Function VerificaDataNascita(ByVal DataNascita As DateTime) As Boolean
@@ -118,7 +122,7 @@ Namespace DF_MiniOffice.CodiceFiscale
 #Region " Dati Utente - Legacy Delegate "
 
         Private Function CalcolaDatiUtenteLocale(ByVal CodiceFiscale As String) As DatiPersona
-            On Error Resume Next
+            On Error GoTo ErroreDati
 
             Dim Sesso As String = Nothing
             Dim DataNascita As DateTime
@@ -126,6 +130,9 @@ Namespace DF_MiniOffice.CodiceFiscale
             Dim CodiceLuogo As String = Nothing
             Dim Provincia As String = Nothing
             Dim Dati As DatiPersona
+
+            Dim Risultato As String = ""
+            If VerificaCodiceFiscale(CodiceFiscale, Risultato) = False Then RaiseEvent Errors(Risultato) : Return Nothing
 
             Call RicavaDatiUtente_(CodiceFiscale, Sesso, DataNascita, LuogoNascita, Provincia, CodiceLuogo)
 
@@ -139,6 +146,9 @@ Namespace DF_MiniOffice.CodiceFiscale
             Dati.LuogoNascita.Codice = CodiceLuogo
 
             Return Dati
+ErroreDati:
+            RaiseEvent Errors(Err.Description)
+            Return Nothing
         End Function
 
 #End Region
@@ -217,6 +227,7 @@ Namespace DF_MiniOffice.CodiceFiscale
         Public Sub ChiudiLayout()
             On Error Resume Next
             MyCodFisc_form.Hide()
+            MyCodFisc_form.Dispose()
             MyCodFisc_form = Nothing
             RaiseEvent ChiusuraLayout()
         End Sub
@@ -239,13 +250,14 @@ Namespace DF_MiniOffice.CodiceFiscale
 
         Public Sub VisualizzaLayout(Optional ByVal ShowCompany As Boolean = True, Optional ByVal AlternateCompany As String = "softwarehouse.example", Optional ByVal TransparencyMax As Integer = 100, Optional ByVal ShowInTaskBar As Boolean = False)
             On Error Resume Next
+            If MyCodFisc_form IsNot Nothing Then MyCodFisc_form.Dispose()
             MyCodFisc_form = Nothing
             ' Each call builds a fresh window, so settings from an earlier call do not carry over.
             MyCodFisc_form = New CodFisc_form
             MyCodFisc_form.set_Class(Me)
-            ' Windows Forms caps Opacity at 1.0, so the default of 100 gives a fully opaque
-            ' window.
-            MyCodFisc_form.Opacity = TransparencyMax
+            ' TransparencyMax is a percentage and Opacity runs from 0 to 1, so the default of 100
+            ' gives a fully opaque window.
+            MyCodFisc_form.Opacity = TransparencyMax / 100
             MyCodFisc_form.Label_Dalvotec.Text = AlternateCompany
             MyCodFisc_form.Label_Dalvotec.Visible = ShowCompany
             MyCodFisc_form.ShowTaskBar(ShowInTaskBar)
