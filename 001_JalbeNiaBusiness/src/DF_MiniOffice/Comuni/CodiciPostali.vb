@@ -347,18 +347,16 @@ Namespace DF_MiniOffice.Comuni
                             End If
                             If result Then
                                 'Continua
-                                Dim ToponimoToAdd As Toponimo = Nothing
+                                Dim ToponimoToAdd As New List(Of Toponimo)
                                 TopCounter += 1
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then ToponimoToAdd = tp
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter >= SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then
-                                    ToponimoToAdd = get_LimitedToponimo()
-                                    Exit For
-                                End If
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then ToponimoToAdd.Add(tp)
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter = SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then ToponimoToAdd.Add(get_LimitedToponimo())
+                                If ToponimoToAdd.Count = 0 Then Continue For
                                 'Aggiunge il toponimo ad un comune esistente
                                 Dim comuneInserito As Boolean = False
                                 For Each itemX As ComuneCodicePostale In MyList
                                     If itemX.idOriginale = tp.idOriginaleComune Then
-                                        itemX.Toponimi.Add(ToponimoToAdd)
+                                        itemX.Toponimi.AddRange(ToponimoToAdd)
                                         comuneInserito = True
                                         Exit For
                                     End If
@@ -366,7 +364,7 @@ Namespace DF_MiniOffice.Comuni
                                 If comuneInserito = False Then
                                     For Each itemX As ComuneCodicePostale In ToAdd
                                         If itemX.idOriginale = tp.idOriginaleComune Then
-                                            itemX.Toponimi.Add(ToponimoToAdd)
+                                            itemX.Toponimi.AddRange(ToponimoToAdd)
                                             comuneInserito = True
                                             Exit For
                                         End If
@@ -377,7 +375,7 @@ Namespace DF_MiniOffice.Comuni
                                                 Dim objY As ComuneCodicePostale = itemX
                                                 objY.Toponimi = New List(Of Toponimo)
                                                 objY.Toponimi.Clear()
-                                                objY.Toponimi.Add(ToponimoToAdd)
+                                                objY.Toponimi.AddRange(ToponimoToAdd)
                                                 objY.Localita = New List(Of Localita)
                                                 ToAdd.Add(objY)
                                                 Exit For
@@ -434,18 +432,16 @@ Namespace DF_MiniOffice.Comuni
                             'Continua
                             If result Then
                                 'Continua
-                                Dim LocalitaToAdd As Localita = Nothing
+                                Dim LocalitaToAdd As New List(Of Localita)
                                 TopCounter += 1
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then LocalitaToAdd = lc
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter >= SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then
-                                    LocalitaToAdd = get_LimitedLocalita()
-                                    Exit For
-                                End If
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then LocalitaToAdd.Add(lc)
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter = SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then LocalitaToAdd.Add(get_LimitedLocalita())
+                                If LocalitaToAdd.Count = 0 Then Continue For
                                 'Aggiunge la localita ad un comune esistente
                                 Dim comuneInserito As Boolean = False
                                 For Each itemX As ComuneCodicePostale In MyList
                                     If itemX.idOriginale = lc.idOriginaleComune Then
-                                        itemX.Localita.Add(LocalitaToAdd)
+                                        itemX.Localita.AddRange(LocalitaToAdd)
                                         comuneInserito = True
                                         Exit For
                                     End If
@@ -453,7 +449,7 @@ Namespace DF_MiniOffice.Comuni
                                 If comuneInserito = False Then
                                     For Each itemX As ComuneCodicePostale In ToAdd
                                         If itemX.idOriginale = lc.idOriginaleComune Then
-                                            itemX.Localita.Add(LocalitaToAdd)
+                                            itemX.Localita.AddRange(LocalitaToAdd)
                                             comuneInserito = True
                                             Exit For
                                         End If
@@ -467,7 +463,7 @@ Namespace DF_MiniOffice.Comuni
                                                 ' shows only the localities that matched.
                                                 objY.Localita = New List(Of Localita)
                                                 objY.Toponimi = New List(Of Toponimo)
-                                                objY.Localita.Add(LocalitaToAdd)
+                                                objY.Localita.AddRange(LocalitaToAdd)
                                                 ToAdd.Add(objY)
                                                 Exit For
                                             End If
