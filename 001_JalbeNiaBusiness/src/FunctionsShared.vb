@@ -58,8 +58,6 @@ Friend Module FunctionsShared
         Dim s As New System.Text.StringBuilder
         s.Append(FunctionsShared.AggiornamentoBanche)
         s.Append(ControlChars.NewLine)
-        s.Append(FunctionsShared.AggiornamentoBanche)
-        s.Append(ControlChars.NewLine)
         s.Append(FunctionsShared.AggiornamentoComuniCodiciPostali)
         s.Append(ControlChars.NewLine)
         s.Append(FunctionsShared.AggiornamentoComuniCodiciCatastali)
