@@ -19,10 +19,10 @@ Namespace Encryption
 
         Public Sub Serialize(ByVal fileName As String, ByVal ToSerialize As Object)
             Try
-                Dim stream As Stream = File.Open(fileName, FileMode.Create)
-                Dim formatter As IFormatter = New BinaryFormatter
-                formatter.Serialize(stream, ToSerialize)
-                stream.Close()
+                Using stream As Stream = File.Open(fileName, FileMode.Create)
+                    Dim formatter As IFormatter = New BinaryFormatter
+                    formatter.Serialize(stream, ToSerialize)
+                End Using
             Catch err As Exception
                 Throw (err)
             End Try
@@ -31,10 +31,10 @@ Namespace Encryption
 
             Try
                 If File.Exists(fileName) Then
-                    Dim stream As Stream = File.Open(fileName, FileMode.Open)
-                    Dim formatter As IFormatter = New BinaryFormatter
-                    DeSerialize = formatter.Deserialize(stream)
-                    stream.Close()
+                    Using stream As Stream = File.Open(fileName, FileMode.Open)
+                        Dim formatter As IFormatter = New BinaryFormatter
+                        DeSerialize = formatter.Deserialize(stream)
+                    End Using
                 Else
                     DeSerialize = Nothing
                 End If
