@@ -89,7 +89,7 @@ Namespace Encryption
                 Dim DecryptionStream As New CryptoStream(Memory_ArBytes, Decryptor, CryptoStreamMode.Read)
                 ReDim ArBytes(value.Length)
                 DecryptionStream.Read(ArBytes, 0, ArBytes.Length)
-                Dim Encoder As New ASCIIEncoding
+                Dim Encoder As New UTF8Encoding
                 text = Encoder.GetString(ArBytes).Replace(vbNullChar, "")
                 Return (text)
             Catch err As Exception
@@ -112,7 +112,7 @@ Namespace Encryption
             Dim text24() As Byte
             Dim text_pad As String
             Try
-                Dim Ext As New ASCIIEncoding()
+                Dim Ext As New UTF8Encoding()
                 Dim text16() As Byte
                 text16 = Ext.GetBytes(value)
                 Dim Rij As New RijndaelManaged()
@@ -148,7 +148,7 @@ Namespace Encryption
         End Sub
         Public Sub New(ByVal SecretKey As String, ByVal Vector As String)
             Me.SecretKey = SecretKey
-            Me.Vector = _DefaultVector
+            Me.Vector = Vector
         End Sub
         Public Shared Function generate_NewSecretKey() As String
             Dim char_Utility As New Utility.CharSets
