@@ -13,12 +13,12 @@ Public Class HexString
     ''' <returns>La stringa esadecimale corrispondente</returns>
     Public Function Encrypt(ByVal value As String) As String
         Try
-            '- Effettua la conversione tramite la codifica ASCII
+            '- Effettua la conversione tramite la codifica UTF8
             '  contenente i caratteri esadecimali
             If value.Length = 0 Then Return String.Empty
 
             Dim Convert As New Hex
-            Return Convert.Encrypt(System.Text.Encoding.ASCII.GetBytes(value))
+            Return Convert.Encrypt(System.Text.Encoding.UTF8.GetBytes(value))
         Catch ex As Exception
             Throw ex
         End Try
@@ -30,9 +30,9 @@ Public Class HexString
     ''' <param name="value">Valore criptato</param>
     Public Function Decrypt(ByVal value As String) As String
         Try
-            '- Effettua la conversione in base alla codifica ASCII
+            '- Effettua la conversione in base alla codifica UTF8
             Dim Convert As New Hex
-            Return System.Text.Encoding.ASCII.GetString(Convert.Decrypt(value))
+            Return System.Text.Encoding.UTF8.GetString(Convert.Decrypt(value))
         Catch ex As Exception
             Throw ex
         End Try
