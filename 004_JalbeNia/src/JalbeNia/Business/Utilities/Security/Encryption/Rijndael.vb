@@ -64,9 +64,7 @@ Namespace JalbeNia.Business.Utilities.Security.Encryption
 
                 _cryptoStream.Read(_decryptedBytes, 0, _decryptedBytes.Length)
 
-                Dim _ASCIIEncoding As New ASCIIEncoding()
-
-                _result = _ASCIIEncoding.GetString(_decryptedBytes).Replace("" & vbNullChar & "", String.Empty)
+                _result = Encoding.UTF8.GetString(_decryptedBytes).Replace("" & vbNullChar & "", String.Empty)
 
             Catch ex As Exception
                 Throw ex
@@ -90,9 +88,7 @@ Namespace JalbeNia.Business.Utilities.Security.Encryption
         End Function
         Public Function Encrypt(ByVal value As String) As Byte()
             Try
-                Dim _ASCIIEncoding As New ASCIIEncoding
-
-                Dim ClearBytes As Byte() = _ASCIIEncoding.GetBytes(value)
+                Dim ClearBytes As Byte() = Encoding.UTF8.GetBytes(value)
                 Dim _rijndael As New RijndaelManaged
                 With _rijndael
                     .KeySize = 256
