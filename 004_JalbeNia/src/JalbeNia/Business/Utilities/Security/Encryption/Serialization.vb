@@ -9,10 +9,10 @@ Namespace JalbeNia.Business.Utilities.Security.Encryption
 
         Public Sub Serialize(ByVal fileName As String, ByVal ToSerialize As Object)
             Try
-                Dim _streamOutput As Stream = File.Open(fileName, FileMode.Create)
-                Dim formatter As IFormatter = New BinaryFormatter()
-                formatter.Serialize(_streamOutput, ToSerialize)
-                _streamOutput.Close()
+                Using _streamOutput As Stream = File.Open(fileName, FileMode.Create)
+                    Dim formatter As IFormatter = New BinaryFormatter()
+                    formatter.Serialize(_streamOutput, ToSerialize)
+                End Using
             Catch ex As Exception
                 Throw ex
             End Try
@@ -22,10 +22,10 @@ Namespace JalbeNia.Business.Utilities.Security.Encryption
             Try
                 If Not File.Exists(fileName) Then Return Nothing
 
-                Dim _streamOutput As Stream = File.Open(fileName, FileMode.Open)
-                Dim formatter As IFormatter = New BinaryFormatter()
-                DeSerialize = formatter.Deserialize(_streamOutput)
-                _streamOutput.Close()
+                Using _streamOutput As Stream = File.Open(fileName, FileMode.Open)
+                    Dim formatter As IFormatter = New BinaryFormatter()
+                    DeSerialize = formatter.Deserialize(_streamOutput)
+                End Using
             Catch ex As Exception
                 Throw ex
             End Try
