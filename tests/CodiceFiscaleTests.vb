@@ -51,6 +51,13 @@ Public Class CodiceFiscaleTests
         Assert.Equal(CodiceFiscale.SessoType.Femmina, p.Sesso)
         Assert.Equal(#3/7/1980#, p.DataNascita)
         Assert.Equal({"ROMA", "RM", "H501"}, {p.LuogoNascita.Comune, p.LuogoNascita.Provincia, p.LuogoNascita.Codice})
+        Assert.Equal(#12/31/2001#, Componente.CalcolaDatiUtente("RSSVEA01T71A271Z").DataNascita)
+    End Sub
+
+    <Fact>
+    Public Sub CalcolaDatiUtente_WrongLengthRaisesErrors()
+        Assert.Equal(Nothing, Componente.CalcolaDatiUtente("RSSMRA80C47"))
+        Assert.Equal({"Lunghezza errata"}, Messaggi)
     End Sub
 
     <Fact>

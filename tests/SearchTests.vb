@@ -122,4 +122,16 @@ Public Class SearchTests
         Assert.Equal({"VIA DEL CORSO", "CORSO BUENOS AIRES"}, l.Select(Function(t) Assert.Single(t.Toponimi).Denominazione))
     End Sub
 
+    <Theory>
+    <InlineData(False, "O", "FOCENE|OSTIA|POSILLIPO|VILLANOVA")>
+    <InlineData(True, "VIA", "VIA DEL COLLEGIO|VIA DEL CORSO|VIA DELLA SCAFA|VIA NAZIONALE")>
+    Public Sub CodiciPostali_CapReachedOnLocalitiesOrStreets_KeepsFourThenPlaceholder(Streets As Boolean, Find As String, Expected As String)
+        Dim e As New Search.Engine
+        e.ComuniCodiciPostali.CrossSearchCriteria = CrossSearchFieldsCriteria.AnyFields
+        If Streets Then e.ComuniCodiciPostali.Toponimo = Find Else e.ComuniCodiciPostali.Localita = Find
+        Dim l = Comuni.CodiciPostali.search(e).List.ComuniCodiciPostali
+        Dim Names = If(Streets, l.SelectMany(Function(c) c.Toponimi).Select(Function(t) t.Denominazione), l.SelectMany(Function(c) c.Localita).Select(Function(c) c.Localita))
+        Assert.Equal({Placeholder}.Concat(Expected.Split("|"c)), Names.OrderBy(Function(n) n, StringComparer.Ordinal))
+    End Sub
+
 End Class

@@ -12,6 +12,7 @@ Public Class SecurityTests
         Dim crypt As String = rj.EncryptToString("Hello")
         Assert.NotEqual("Hello", crypt)
         Assert.Equal("Hello", rj.DecryptFromString(crypt))
+        Assert.Equal("Città più bella", rj.DecryptFromString(rj.EncryptToString("Città più bella")))
     End Sub
 
     <Fact>
@@ -19,6 +20,7 @@ Public Class SecurityTests
         Dim hs As New HexString
         Assert.Equal("48656C6C6F", hs.Encrypt("Hello"))
         Assert.Equal("Hello", hs.Decrypt("48656C6C6F"))
+        Assert.Equal("Città più bella", hs.Decrypt(hs.Encrypt("Città più bella")))
     End Sub
 
     <Fact>
@@ -52,6 +54,7 @@ Public Class SecurityTests
         Dim rc As New RC2(RC2.generate_NewSecretKey(), RC2.generate_NewVector())
         Assert.Equal("Hello", rc.DecryptFromString(rc.EncryptToString("Hello")))
         Assert.Equal("Hello", rc.Decrypt(rc.Encrypt("Hello")))
+        Assert.Equal("Città più bella", rc.Decrypt(rc.Encrypt("Città più bella")))
     End Sub
 
     <Fact>
