@@ -183,14 +183,14 @@ Friend Module FunctionsShared
     End Function
 
     ''' <summary>
-    ''' Passed with get2 to the decoder for every encoded Istituto in Banche.UnDoIt, so it must
+    ''' Passed with get_Vector to the decoder for every encoded Istituto in Banche.UnDoIt, so it must
     ''' stay paired with the embedded data.
     ''' </summary>
-    Friend Function get1() As String
+    Friend Function get_SecretKey() As String
         Return "faWk9Yer66RA7xM3H2LQl74XifG6zGCQUbBCOZTsL7v="
     End Function
 
-    Friend Function get2() As String
+    Friend Function get_Vector() As String
         Return "MAbmnlr909JZYhlpfJ1SdgF="
     End Function
 

@@ -61,13 +61,13 @@ Namespace DF_MiniOffice
         Private Shared Function UnDoIt(ByVal Items As List(Of Banca)) As List(Of Banca)
             Try
                 Dim g As New List(Of Banca)
-                Dim x1 As String = FunctionsShared.get1()
-                Dim x2 As String = FunctionsShared.get2()
+                Dim SecretKey As String = FunctionsShared.get_SecretKey()
+                Dim Vector As String = FunctionsShared.get_Vector()
 
                 For Each mc As Banca In Items
                     ' The same Banca instances are decoded in place and returned. The encoded
                     ' value is then dropped, so each loaded list can be decoded only once.
-                    mc.Istituto = Utility.Prot.Dec.Dec.c(mc.EN_Istituto, x1, x2)
+                    mc.Istituto = Utility.Prot.Dec.Dec.Decrypt(mc.EN_Istituto, SecretKey, Vector)
                     mc.EN_Istituto = Nothing
                     g.Add(mc)
                 Next

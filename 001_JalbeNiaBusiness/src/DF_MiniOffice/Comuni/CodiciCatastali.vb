@@ -38,13 +38,13 @@ Namespace DF_MiniOffice.Comuni
         Private Shared Function UnDoIt(ByVal Items As List(Of Types.ComuneCodiceCatastale)) As List(Of Types.ComuneCodiceCatastale)
             Try
                 Dim lt As New List(Of Types.ComuneCodiceCatastale)
-                Dim k1 As String = FunctionsShared.get1()
-                Dim k2 As String = FunctionsShared.get2()
+                Dim SecretKey As String = FunctionsShared.get_SecretKey()
+                Dim Vector As String = FunctionsShared.get_Vector()
 
                 For Each dato As Types.ComuneCodiceCatastale In Items
                     ' The name is stored encoded and decoded once at load. The encoded copy is
                     ' then cleared, so only the plain name stays in memory.
-                    dato.Comune = Dec.Dec.c(dato.EN_Comune, k1, k2)
+                    dato.Comune = Dec.Dec.Decrypt(dato.EN_Comune, SecretKey, Vector)
                     dato.EN_Comune = Nothing
                     lt.Add(dato)
                 Next

@@ -65,12 +65,12 @@ Namespace DF_MiniOffice.Comuni
 
         Dim rt As New List(Of Types.ComuneCodiceFiscale)
 
-        Dim enc1 As String = FunctionsShared.get1
-        Dim enc2 As String = FunctionsShared.get2
+        Dim SecretKey As String = FunctionsShared.get_SecretKey()
+        Dim Vector As String = FunctionsShared.get_Vector()
 
         For Each t As Types.ComuneCodiceFiscale In Items
 
-          t.Comune = Utility.Prot.Dec.Dec.c(t.EN_Comune, enc1, enc2)
+          t.Comune = Utility.Prot.Dec.Dec.Decrypt(t.EN_Comune, SecretKey, Vector)
 
           ' The encrypted name is dropped once decrypted, so the same items cannot be decrypted a
           ' second time.

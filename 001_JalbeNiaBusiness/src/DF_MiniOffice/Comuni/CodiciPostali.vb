@@ -64,22 +64,22 @@ Namespace DF_MiniOffice.Comuni
                 'Carica la lista decodificandola
                 Dim ret As New List(Of ComuneCodicePostale)
                 ' Both values are read once per load and used for every field.
-                Dim pwA As String = get1()
-                Dim pwB As String = get2()
+                Dim SecretKey As String = get_SecretKey()
+                Dim Vector As String = get_Vector()
                 For Each item As ComuneCodicePostale In Items
                     'Comune
-                    item.Comune = Utility.Prot.Dec.Dec.c(item.EN_Comune, pwA, pwB)
+                    item.Comune = Utility.Prot.Dec.Dec.Decrypt(item.EN_Comune, SecretKey, Vector)
                     item.EN_Comune = Nothing
                     'Comune.Provincia
-                    item.Provincia.Provincia = Utility.Prot.Dec.Dec.c(item.Provincia.EN_Provincia, pwA, pwB)
+                    item.Provincia.Provincia = Utility.Prot.Dec.Dec.Decrypt(item.Provincia.EN_Provincia, SecretKey, Vector)
                     item.Provincia.EN_Provincia = Nothing
                     'Comune.Provincia.Regione
-                    item.Provincia.Regione.Regione = Utility.Prot.Dec.Dec.c(item.Provincia.Regione.EN_Regione, pwA, pwB)
+                    item.Provincia.Regione.Regione = Utility.Prot.Dec.Dec.Decrypt(item.Provincia.Regione.EN_Regione, SecretKey, Vector)
                     item.Provincia.Regione.EN_Regione = Nothing
                     'Comuni.Localita
                     Dim loc As New List(Of Localita)
                     For Each lc As Localita In item.Localita
-                        lc.CAP = Utility.Prot.Dec.Dec.c(lc.EN_CAP, pwA, pwB)
+                        lc.CAP = Utility.Prot.Dec.Dec.Decrypt(lc.EN_CAP, SecretKey, Vector)
                         lc.EN_CAP = Nothing
                         loc.Add(lc)
                     Next
@@ -89,7 +89,7 @@ Namespace DF_MiniOffice.Comuni
                     'Comuni.Toponimi
                     Dim top As New List(Of Toponimo)
                     For Each tp As Toponimo In item.Toponimi
-                        tp.Denominazione = Utility.Prot.Dec.Dec.c(tp.EN_Denominazione, pwA, pwB)
+                        tp.Denominazione = Utility.Prot.Dec.Dec.Decrypt(tp.EN_Denominazione, SecretKey, Vector)
                         tp.EN_Denominazione = Nothing
                         top.Add(tp)
                     Next

@@ -44,12 +44,12 @@ Public Class Internazionali
         Try
 
             Dim l As New List(Of Types.PrefissoTelefonicoInternazionale)
-            Dim ks As String = FunctionsShared.get1()
-            Dim iv As String = FunctionsShared.get2()
+            Dim SecretKey As String = FunctionsShared.get_SecretKey()
+            Dim Vector As String = FunctionsShared.get_Vector()
 
             For Each pt As Types.PrefissoTelefonicoInternazionale In Items
 
-                pt.Paese = Utility.Prot.Dec.Dec.c(pt.EN_Paese, ks, iv)
+                pt.Paese = Utility.Prot.Dec.Dec.Decrypt(pt.EN_Paese, SecretKey, Vector)
 
                 ' Must follow the decode above, which reads this field. Only the country name is
                 ' decoded, and the prefix is kept as loaded.

@@ -39,11 +39,11 @@ Public Class Nazionali
 
         Try
             Retval = New List(Of JalbeNia.Business.DF_MiniOffice.Types.PrefissoTelefonicoNazionale)
-            Dim s1 As String = FunctionsShared.get1()
-            Dim s2 As String = FunctionsShared.get2()
+            Dim SecretKey As String = FunctionsShared.get_SecretKey()
+            Dim Vector As String = FunctionsShared.get_Vector()
 
             For Each item As JalbeNia.Business.DF_MiniOffice.Types.PrefissoTelefonicoNazionale In Items
-                item.DistrettoTelefonico = JalbeNia.Business.DF_MiniOffice.Utility.Prot.Dec.Dec.c(item.EN_DistrettoTelefonico, s1, s2)
+                item.DistrettoTelefonico = JalbeNia.Business.DF_MiniOffice.Utility.Prot.Dec.Dec.Decrypt(item.EN_DistrettoTelefonico, SecretKey, Vector)
                 item.EN_DistrettoTelefonico = Nothing
                 Retval.Add(item)
             Next
