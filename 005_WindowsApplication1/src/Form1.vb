@@ -3,16 +3,16 @@ Public Class Form1
     ''' Form1_Load overwrites both fields, so Button1 always uses the pair made at load time. The
     ''' pair lives only in memory and changes on every launch.
     ''' </summary>
-    Dim get1 As String = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewSecretKey()
-    Dim get2 As String = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewVector()
+    Dim SecretKey As String = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewSecretKey()
+    Dim Vector As String = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewVector()
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim mess As String = "Hello"
         Dim crypt As String = String.Empty
         Dim decrypt As String = String.Empty
 
         Dim rj As New JalbeNia.Business.Utilities.Security.Encryption.Rijndael
-        rj.SecretKey = get1 'inserisco la chiave
-        rj.Vector = get2    'inserisco il vettore
+        rj.SecretKey = SecretKey 'inserisco la chiave
+        rj.Vector = Vector       'inserisco il vettore
 
         'Cifro il messaggio
         crypt = rj.EncryptToString(mess)
@@ -52,11 +52,10 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim rj As New JalbeNia.Business.Utilities.Security.Encryption.Rijndael
         ' Key and vector are made together and must stay a pair: text encrypted with one pair
         ' reads back only with that same pair.
-        get1 = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewSecretKey()
-        get2 = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewVector()
+        SecretKey = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewSecretKey()
+        Vector = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewVector()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -103,7 +102,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' This key is separate from get1 and get2, so copying it does not change the pair Button1
+        ' This key is separate from SecretKey and Vector, so copying it does not change the pair Button1
         ' uses.
         Dim v As String = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewSecretKey()
         MsgBox(v)
