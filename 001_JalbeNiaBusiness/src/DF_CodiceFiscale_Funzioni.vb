@@ -236,42 +236,42 @@ Friend Module DF_CodiceFiscale_Funzioni
         ' ***********************************************************************************************************
         On Error Resume Next
         ' ***********************************************************************************************************
-        Dim da1 As String = Nothing : Dim da2 As String = Nothing : Dim da3 As String = Nothing : Dim da4 As String = Nothing : Dim da5 As String = Nothing : Dim da6 As String = Nothing
+        Dim Comune As String = Nothing : Dim Giorno As String = Nothing : Dim Provincia As String = Nothing : Dim Mese As String = Nothing : Dim Anno As String = Nothing : Dim CodiceComune As String = Nothing
         ' ***********************************************************************************************************
         If Val(Mid(UCase(CodiceFiscale), 10, 2)) >= 32 Then Sesso = "F"
         If Val(Mid(UCase(CodiceFiscale), 10, 2)) < 32 Then Sesso = "M"
-        da4 = Nothing
-        da2 = Nothing
-        da5 = Nothing
-        ' A letter outside the twelve month letters leaves da4 as Nothing, so the date text
+        Mese = Nothing
+        Giorno = Nothing
+        Anno = Nothing
+        ' A letter outside the twelve month letters leaves Mese as Nothing, so the date text
         ' has no month.
-        If Mid(UCase(CodiceFiscale), 9, 1) = "A" Then da4 = "1"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "B" Then da4 = "2"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "C" Then da4 = "3"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "D" Then da4 = "4"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "E" Then da4 = "5"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "H" Then da4 = "6"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "L" Then da4 = "7"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "M" Then da4 = "8"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "P" Then da4 = "9"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "R" Then da4 = "10"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "S" Then da4 = "11"
-        If Mid(UCase(CodiceFiscale), 9, 1) = "T" Then da4 = "12"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "A" Then Mese = "1"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "B" Then Mese = "2"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "C" Then Mese = "3"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "D" Then Mese = "4"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "E" Then Mese = "5"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "H" Then Mese = "6"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "L" Then Mese = "7"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "M" Then Mese = "8"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "P" Then Mese = "9"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "R" Then Mese = "10"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "S" Then Mese = "11"
+        If Mid(UCase(CodiceFiscale), 9, 1) = "T" Then Mese = "12"
         ' Str puts a leading space before positive numbers, which is why the parts are trimmed
         ' when the date is built.
-        If Sesso = "F" Then da2 = Str(Val(Mid(UCase(CodiceFiscale), 10, 2)) - 40)
-        If Sesso = "M" Then da2 = Mid(UCase(CodiceFiscale), 10, 2)
-        da5 = Mid(UCase(CodiceFiscale), 7, 2)
-        ' Positions 12 to 15 hold the town code; when it is not in the table, da1 and da3 stay
-        ' Nothing.
-        da6 = Mid(UCase(CodiceFiscale), 12, 4)
+        If Sesso = "F" Then Giorno = Str(Val(Mid(UCase(CodiceFiscale), 10, 2)) - 40)
+        If Sesso = "M" Then Giorno = Mid(UCase(CodiceFiscale), 10, 2)
+        Anno = Mid(UCase(CodiceFiscale), 7, 2)
+        ' Positions 12 to 15 hold the town code; when it is not in the table, Comune and
+        ' Provincia stay Nothing.
+        CodiceComune = Mid(UCase(CodiceFiscale), 12, 4)
         ' ***********************************************************************************************************
-        Call RestituisciComunebyCodice_(da6, da1, da3)
+        Call RestituisciComunebyCodice_(CodiceComune, Comune, Provincia)
         ' ***********************************************************************************************************
-        DataNascita = Trim(da2) & "/" & Trim(da4) & "/" & If(Val(da5) > Year(Now) Mod 100, "19", "20") & Trim(da5)
-        LuogoNascita = UCase(da1)
-        LuogoNascitaProvincia = UCase(da3)
-        LuogoNascitaCodice = UCase(da6)
+        DataNascita = Trim(Giorno) & "/" & Trim(Mese) & "/" & If(Val(Anno) > Year(Now) Mod 100, "19", "20") & Trim(Anno)
+        LuogoNascita = UCase(Comune)
+        LuogoNascitaProvincia = UCase(Provincia)
+        LuogoNascitaCodice = UCase(CodiceComune)
         ' ***********************************************************************************************************
     End Sub
 
