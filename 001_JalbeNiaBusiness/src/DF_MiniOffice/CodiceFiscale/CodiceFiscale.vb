@@ -160,7 +160,7 @@ ErroreDati:
         Public Sub Event_SendLayoutClosing(Optional ByVal CheckControl As String = "")
             ' The default empty argument never matches, so the event is raised only when
             ' "CodiceFiscale" is passed.
-            If "CodiceFiscale" = CheckControl Then RaiseEvent ChiusuraLayout()
+            If CheckString = CheckControl Then RaiseEvent ChiusuraLayout()
         End Sub
 
 #End Region

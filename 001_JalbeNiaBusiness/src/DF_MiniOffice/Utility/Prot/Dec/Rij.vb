@@ -15,8 +15,7 @@ Namespace DF_MiniOffice.Utility.Prot.Dec
                 Dim Cst As New CryptoStream(MS, TransformA, CryptoStreamMode.Read)
                 Dim b(value.Length) As Byte
                 Cst.Read(b, 0, b.Length)
-                Dim encoding2 As New ASCIIEncoding()
-                Return encoding2.GetString(b)
+                Return Encoding.ASCII.GetString(b)
             Catch ex As System.Exception
                 Throw ex
             End Try

@@ -19,11 +19,9 @@ Namespace DF_MiniOffice.Utility.Prot.Dec
 
         Friend Shared Function DeSer(ByVal FileStream As Stream) As Object
             Try
-                Dim Formatter As IFormatter
                 Dim BinaryFormatter As BinaryFormatter = New BinaryFormatter()
                 BinaryFormatter.AssemblyFormat = Formatters.FormatterAssemblyStyle.Simple
-                Formatter = BinaryFormatter
-                Return Formatter.Deserialize(FileStream)
+                Return BinaryFormatter.Deserialize(FileStream)
             Catch ex As System.Exception
                 Throw ex
             End Try
