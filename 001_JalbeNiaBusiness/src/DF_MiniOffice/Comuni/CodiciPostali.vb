@@ -64,22 +64,22 @@ Namespace DF_MiniOffice.Comuni
                 'Carica la lista decodificandola
                 Dim ret As New List(Of ComuneCodicePostale)
                 ' Both values are read once per load and used for every field.
-                Dim pwA As String = get1()
-                Dim pwB As String = get2()
+                Dim SecretKey As String = get_SecretKey()
+                Dim Vector As String = get_Vector()
                 For Each item As ComuneCodicePostale In Items
                     'Comune
-                    item.Comune = Utility.Prot.Dec.Dec.c(item.EN_Comune, pwA, pwB)
+                    item.Comune = Utility.Prot.Dec.Dec.Decrypt(item.EN_Comune, SecretKey, Vector)
                     item.EN_Comune = Nothing
                     'Comune.Provincia
-                    item.Provincia.Provincia = Utility.Prot.Dec.Dec.c(item.Provincia.EN_Provincia, pwA, pwB)
+                    item.Provincia.Provincia = Utility.Prot.Dec.Dec.Decrypt(item.Provincia.EN_Provincia, SecretKey, Vector)
                     item.Provincia.EN_Provincia = Nothing
                     'Comune.Provincia.Regione
-                    item.Provincia.Regione.Regione = Utility.Prot.Dec.Dec.c(item.Provincia.Regione.EN_Regione, pwA, pwB)
+                    item.Provincia.Regione.Regione = Utility.Prot.Dec.Dec.Decrypt(item.Provincia.Regione.EN_Regione, SecretKey, Vector)
                     item.Provincia.Regione.EN_Regione = Nothing
                     'Comuni.Localita
                     Dim loc As New List(Of Localita)
                     For Each lc As Localita In item.Localita
-                        lc.CAP = Utility.Prot.Dec.Dec.c(lc.EN_CAP, pwA, pwB)
+                        lc.CAP = Utility.Prot.Dec.Dec.Decrypt(lc.EN_CAP, SecretKey, Vector)
                         lc.EN_CAP = Nothing
                         loc.Add(lc)
                     Next
@@ -89,7 +89,7 @@ Namespace DF_MiniOffice.Comuni
                     'Comuni.Toponimi
                     Dim top As New List(Of Toponimo)
                     For Each tp As Toponimo In item.Toponimi
-                        tp.Denominazione = Utility.Prot.Dec.Dec.c(tp.EN_Denominazione, pwA, pwB)
+                        tp.Denominazione = Utility.Prot.Dec.Dec.Decrypt(tp.EN_Denominazione, SecretKey, Vector)
                         tp.EN_Denominazione = Nothing
                         top.Add(tp)
                     Next
@@ -347,18 +347,16 @@ Namespace DF_MiniOffice.Comuni
                             End If
                             If result Then
                                 'Continua
-                                Dim ToponimoToAdd As Toponimo = Nothing
+                                Dim ToponimoToAdd As New List(Of Toponimo)
                                 TopCounter += 1
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then ToponimoToAdd = tp
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter >= SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then
-                                    ToponimoToAdd = get_LimitedToponimo()
-                                    Exit For
-                                End If
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then ToponimoToAdd.Add(tp)
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter = SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then ToponimoToAdd.Add(get_LimitedToponimo())
+                                If ToponimoToAdd.Count = 0 Then Continue For
                                 'Aggiunge il toponimo ad un comune esistente
                                 Dim comuneInserito As Boolean = False
                                 For Each itemX As ComuneCodicePostale In MyList
                                     If itemX.idOriginale = tp.idOriginaleComune Then
-                                        itemX.Toponimi.Add(ToponimoToAdd)
+                                        itemX.Toponimi.AddRange(ToponimoToAdd)
                                         comuneInserito = True
                                         Exit For
                                     End If
@@ -366,7 +364,7 @@ Namespace DF_MiniOffice.Comuni
                                 If comuneInserito = False Then
                                     For Each itemX As ComuneCodicePostale In ToAdd
                                         If itemX.idOriginale = tp.idOriginaleComune Then
-                                            itemX.Toponimi.Add(ToponimoToAdd)
+                                            itemX.Toponimi.AddRange(ToponimoToAdd)
                                             comuneInserito = True
                                             Exit For
                                         End If
@@ -377,7 +375,7 @@ Namespace DF_MiniOffice.Comuni
                                                 Dim objY As ComuneCodicePostale = itemX
                                                 objY.Toponimi = New List(Of Toponimo)
                                                 objY.Toponimi.Clear()
-                                                objY.Toponimi.Add(ToponimoToAdd)
+                                                objY.Toponimi.AddRange(ToponimoToAdd)
                                                 objY.Localita = New List(Of Localita)
                                                 ToAdd.Add(objY)
                                                 Exit For
@@ -434,18 +432,16 @@ Namespace DF_MiniOffice.Comuni
                             'Continua
                             If result Then
                                 'Continua
-                                Dim LocalitaToAdd As Localita = Nothing
+                                Dim LocalitaToAdd As New List(Of Localita)
                                 TopCounter += 1
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then LocalitaToAdd = lc
-                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter >= SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then
-                                    LocalitaToAdd = get_LimitedLocalita()
-                                    Exit For
-                                End If
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) >= TopCounter OrElse SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) < 0 Then LocalitaToAdd.Add(lc)
+                                If SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) > 0 AndAlso TopCounter = SearchParameters.ComuniCodiciPostali(Types.Kind.ComuniCodiciPostali) Then LocalitaToAdd.Add(get_LimitedLocalita())
+                                If LocalitaToAdd.Count = 0 Then Continue For
                                 'Aggiunge la localita ad un comune esistente
                                 Dim comuneInserito As Boolean = False
                                 For Each itemX As ComuneCodicePostale In MyList
                                     If itemX.idOriginale = lc.idOriginaleComune Then
-                                        itemX.Localita.Add(LocalitaToAdd)
+                                        itemX.Localita.AddRange(LocalitaToAdd)
                                         comuneInserito = True
                                         Exit For
                                     End If
@@ -453,7 +449,7 @@ Namespace DF_MiniOffice.Comuni
                                 If comuneInserito = False Then
                                     For Each itemX As ComuneCodicePostale In ToAdd
                                         If itemX.idOriginale = lc.idOriginaleComune Then
-                                            itemX.Localita.Add(LocalitaToAdd)
+                                            itemX.Localita.AddRange(LocalitaToAdd)
                                             comuneInserito = True
                                             Exit For
                                         End If
@@ -467,7 +463,7 @@ Namespace DF_MiniOffice.Comuni
                                                 ' shows only the localities that matched.
                                                 objY.Localita = New List(Of Localita)
                                                 objY.Toponimi = New List(Of Toponimo)
-                                                objY.Localita.Add(LocalitaToAdd)
+                                                objY.Localita.AddRange(LocalitaToAdd)
                                                 ToAdd.Add(objY)
                                                 Exit For
                                             End If
