@@ -102,8 +102,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' This key is separate from SecretKey and Vector, so copying it does not change the pair Button1
-        ' uses.
+        ' This key is separate from SecretKey and Vector, so copying it does not change the pair
+        ' Button1 uses.
         Dim v As String = JalbeNia.Business.Utilities.Security.Encryption.Rijndael.generate_NewSecretKey()
         MsgBox(v)
         Clipboard.SetText(v)
